@@ -73,14 +73,14 @@ Partial Public Class FormCon
                 e.Graphics.FillEllipse(L2Br, CInt(L2K - 90), CInt(F2su - 90), 180, 180)
                 e.Graphics.FillEllipse(L2Br1, CInt(L2K - 2), CInt(F2su - 2), 3, 3)
 
-                ' Row 0 of hoku is scratch: column 0 is the rotation added to every star, and
-                ' column 1 holds each star's working angle in turn.
-                hoku(0, 0) = (360 - hoku(0, 0))
+                ' Row 0 of hoku: column 0 is the rotation that Hokkyoku set, left as it is so that
+                ' every paint draws the same, and column 1 holds each star's working angle in turn.
                 For F2tu = 1 To 12
                     ' Stars are rows 1 to 12, with the angle in degrees in column 1 and the
-                    ' distance from centre in pixels in column 2. One subtraction only folds sums
-                    ' below 720 into range, e.g. 350 + 20 = 370 becomes 10.
-                    hoku(0, 1) = (hoku(0, 0) + hoku(F2tu, 1))
+                    ' distance from centre in pixels in column 2. Each is turned by 360 minus the
+                    ' rotation. One subtraction only folds sums below 720 into range, e.g. 350 + 20
+                    ' = 370 becomes 10.
+                    hoku(0, 1) = (360 - hoku(0, 0) + hoku(F2tu, 1))
                     If 360 <= hoku(0, 1) Then
                         hoku(0, 1) = (hoku(0, 1) - 360)
                     End If
