@@ -139,6 +139,7 @@ Public Class FileJobTests
             p.FileIn(2, "none.txt")
             p("TextBoxBou1").Text = "水"
             Assert.NotNull(p.Answer(DialogResult.OK, Sub() p.Run("PoCoBouYomikomi")))
+            Assert.Equal("水", p("TextBoxBou1").Text)
         End Using
     End Sub
 End Class
