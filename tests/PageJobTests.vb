@@ -83,9 +83,11 @@ Public Class PageJobTests
     <Fact>
     Public Sub HeightIsComputedFromTheFiveBoxes()
         Using p As New Poco
-            For Each pair In {({"TextBoxSokkou1", "10"}), ({"TextBoxSokkou2", "45"}), ({"TextBoxSokkou3", "1"}), ({"TextBoxSokkou4", "1"}), ({"TextBoxSokkou5", "1.5"})}
-                p(pair(0)).Text = pair(1)
-            Next
+            p("TextBoxSokkou1").Text = "10"
+            p("TextBoxSokkou2").Text = "45"
+            p("TextBoxSokkou3").Text = "1"
+            p("TextBoxSokkou4").Text = "1"
+            p("TextBoxSokkou5").Text = "1.5"
             p("MISok").PerformClick()
             Assert.Equal("11.5", p("TextBox1").Text)
             Assert.True(p("TextBoxSokkou1").Visible)
