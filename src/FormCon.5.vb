@@ -420,9 +420,13 @@ Partial Public Class FormCon
 
         Label5.Text = "目標物の高さ"
         ' height = s1 * s3 * s4 * tan(s2 degrees) + s5. Example: 10, 1, 1, 45, 1.5 gives 11.5.
-        ' Empty or non-numeric fields make CSng throw. The format drops a leading zero, so 0.5
-        ' shows as ".5".
-        TextBox1.Text = Format(CSng(TextBoxSokkou1.Text) * CSng(TextBoxSokkou3.Text) * CSng(TextBoxSokkou4.Text) * Math.Tan(CSng(TextBoxSokkou2.Text) * Math.PI / 180) + CSng(TextBoxSokkou5.Text), "#,###.###")
+        ' Empty or non-numeric fields make CSng throw; the menu and the button alike then show a
+        ' message and keep the last result. The format drops a leading zero, so 0.5 shows as ".5".
+        Try
+            TextBox1.Text = Format(CSng(TextBoxSokkou1.Text) * CSng(TextBoxSokkou3.Text) * CSng(TextBoxSokkou4.Text) * Math.Tan(CSng(TextBoxSokkou2.Text) * Math.PI / 180) + CSng(TextBoxSokkou5.Text), "#,###.###")
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
 
         PictureBox1.Refresh()
     End Sub

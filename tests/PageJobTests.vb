@@ -96,6 +96,10 @@ Public Class PageJobTests
             p("TextBoxSokkou2").Text = "abc"
             Assert.NotNull(p.Answer(DialogResult.OK, Sub() p("ButtonByo").PerformClick()))
             Assert.Equal("11.5", p("TextBox1").Text)
+            ' So does the menu, with an empty box: the program goes on.
+            p("TextBoxSokkou2").Text = ""
+            Assert.NotNull(p.Answer(DialogResult.OK, Sub() p("MISok").PerformClick()))
+            Assert.Equal("11.5", p("TextBox1").Text)
         End Using
     End Sub
 
