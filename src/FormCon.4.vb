@@ -322,11 +322,10 @@ Partial Public Class FormCon
             Dim sr As StreamReader = New StreamReader(FullFileName(2))
             InputFile = ""
             TextBoxBou1.Text = ""
-            ' The loop appends once more after ReadLine returns Nothing, so the loaded text always
-            ' ends with an extra line break.
+            ' Each line read is added with a line break; the Nothing at the end adds none.
             Do
                 InputFile = sr.ReadLine
-                TextBoxBou1.Text = TextBoxBou1.Text & InputFile & vbCrLf
+                If Not InputFile Is Nothing Then TextBoxBou1.Text = TextBoxBou1.Text & InputFile & vbCrLf
             Loop While Not InputFile Is Nothing
             sr.Close()
         Catch ex As Exception
@@ -336,10 +335,10 @@ Partial Public Class FormCon
 
     Private Sub PoCoBouHozon()
         Try
-            ' This overwrites the whole notes file, and WriteLine adds a line break after the
-            ' text.
+            ' This overwrites the whole notes file with the text as it is, so loading and saving
+            ' again adds no lines.
             Dim sw As StreamWriter = New StreamWriter(FullFileName(2))
-            sw.WriteLine(TextBoxBou1.Text)
+            sw.Write(TextBoxBou1.Text)
             sw.Close()
 
         Catch ex As Exception
