@@ -62,6 +62,8 @@ Partial Public Class FormCon
                 e.Graphics.DrawString("南", CType(FG1, Font), BlackBrush, CSng(mixt), CSng(miyt))
                 e.Graphics.DrawString("西", CType(FG1, Font), BlackBrush, CSng(nixt), CSng(niyt))
                 e.Graphics.DrawString("東", CType(FG1, Font), BlackBrush, CSng(hixt), CSng(hiyt))
+                SHP.Dispose() : SHP1.Dispose() : SIk.Dispose() : Ek.Dispose() : FG1.Dispose()
+                SHImg.Dispose() : SHBufa.Dispose()
 
             Case 2
                 Dim L2Br, L2Br1, L2Br2 As SolidBrush, L2La, L2Lo, L2K, F2su As Object, F2tu As Integer, L2FG As Object
@@ -98,11 +100,13 @@ Partial Public Class FormCon
                 e.Graphics.DrawString("西", CType(L2FG, Font), BlackBrush, 46, 205)
                 e.Graphics.DrawString("東", CType(L2FG, Font), BlackBrush, 181, 205)
                 e.Graphics.DrawString("南", CType(L2FG, Font), BlackBrush, 111, 220)
+                L2Br.Dispose() : L2Br1.Dispose() : L2Br2.Dispose() : L2FG.Dispose()
 
             Case 11
                 Dim NT_Img As Image
                 NT_Img = ImageList1.Images(1)
                 e.Graphics.DrawImage(NT_Img, 72, 0)
+                NT_Img.Dispose()
 
             Case 12 '北極星
                 Dim NkX, NkY, NM, NS, NFont As Object, NI As Integer
@@ -134,6 +138,7 @@ Partial Public Class FormCon
                 e.Graphics.DrawString("カシオペア座", CType(NFont, Font), NT_Br2, 20, 65)
                 e.Graphics.DrawString("北極星", CType(NFont, Font), NT_Br2, 100, 55)
                 e.Graphics.DrawString("北斗七星", CType(NFont, Font), NT_Br2, 165, 80)
+                NT_Br.Dispose() : NT_Br1.Dispose() : NT_Br2.Dispose() : NFont.Dispose()
 
             Case 3, 13
 
@@ -242,6 +247,7 @@ Partial Public Class FormCon
                             e.Graphics.DrawString(CStr(KCol14 - 6), CType(FG11, Font), BlackBrush, CSng(Hx - 5), CSng(Hy))
                     End Select
                 Next
+                SDraw.Dispose() : myGra.Dispose() : FG11.Dispose()
 
             Case 4, 14 '黄緯
 
@@ -254,6 +260,7 @@ Partial Public Class FormCon
                     '背景
                     Img341 = ImageList1.Images(3)
                     e.Graphics.DrawImage(Img341, 30, 0)
+                    Img341.Dispose()
                 End If
                 e.Graphics.FillEllipse(BlackBrush, CInt(KenX), CInt(KenY), 5, 5)
 
@@ -277,9 +284,13 @@ Partial Public Class FormCon
                     FG341 = New Font("MS UI Gothic", 9, FontStyle.Bold)
                     e.Graphics.DrawString(Str((futot - 27) * 10), CType(FG341, Font), BlackBrush, CSng(ens), CSng(enst))
                     e.Graphics.DrawString("視点", CType(FG341, Font), BlackBrush, CSng(KenX + 10), CSng(KenY - 3))
+                    FG341.Dispose()
                 Next
 
         End Select
+        ' Pens, brushes, fonts and the ImageList's image copies are made anew on each paint and
+        ' are released when it is done.
+        BlackPen.Dispose() : BlackBrush.Dispose()
     End Sub
 
 End Class
