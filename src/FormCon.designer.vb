@@ -1,6 +1,9 @@
+Option Strict Off
+Option Explicit On 
 Partial Public Class FormCon
     Inherits System.Windows.Forms.Form
 
+#Region " Windows フォーム デザイナで生成されたコード "
     'メモ: 以下のプロシージャは Windows Form デザイナで必要です。
     'Windows フォーム デザイナを使用して変更できます。  
     'コード エディタを使って変更しないでください。
@@ -950,5 +953,6 @@ Partial Public Class FormCon
         Me.Text = "ポコンパス v4.0.0 cf1f1"
 
     End Sub
+#End Region
 
 End Class
