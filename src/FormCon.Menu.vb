@@ -146,7 +146,7 @@ Partial Public Class FormCon
             Tyosaku()
 
         ElseIf menuText = "バージョン情報" Then
-            Dim result As MsgBoxResult = MsgBox("ポコンパス v4.0.0 cf1f1" + Chr(13) + Chr(10) + "作成 平成２０年１１月２９日" + Chr(13) + Chr(10) + ".NET Compact Framework 1.*版" + Chr(13) + Chr(10) + ".NET Framework 1.*版", 0, "バージョン情報")
+            MsgBox("ポコンパス v4.0.0 cf1f1" + vbCrLf + "作成 平成２０年１１月２９日" + vbCrLf + ".NET Compact Framework 1.*版" + vbCrLf + ".NET Framework 1.*版", MsgBoxStyle.OkOnly, "バージョン情報")
         End If
     End Sub
 
@@ -229,7 +229,6 @@ Partial Public Class FormCon
         Dim nowMinute As Object
 
         Dim nowHour As Object
-        Dim nowSecond As Object
         Dim ch As Object
         Dim sh As Object
         Dim kix1 As Object
@@ -238,7 +237,6 @@ Partial Public Class FormCon
 
         nowHour = Hour(MyTime)
         nowMinute = Minute(MyTime)
-        nowSecond = Second(MyTime)
         Label5.Size = New Size(102, 16)
         TextBox1.Location = New Point(106, 4)
         TextBox1.Size = New Size(82, 23)
@@ -352,18 +350,18 @@ Partial Public Class FormCon
         'この値においてある時刻が北極星の位置
         '１２月上旬の場合 '-15*8=-120ddo
         nowHours = Hour(MyTime) + Minute(MyTime) / 60
-        Hoku(0, 0) = 30 * 13 - 30 * NowMonth
-        Hoku(0, 0) = Hoku(0, 0) - NowDay
+        hoku(0, 0) = 30 * 13 - 30 * NowMonth
+        hoku(0, 0) = hoku(0, 0) - NowDay
         ' 15 degrees per hour, subtracted, so later hours give a smaller angle; seconds are
         ' ignored. Example: 1 Jan 00:00 gives 390 - 30 - 1 = 359, plus 360 = 719, wrapped to 359.
-        Hoku(0, 0) = 15 * 24 - (nowHours * 15) + Hoku(0, 0)
-        If Hoku(0, 0) < 0 Then
-            Hoku(0, 0) = Hoku(0, 0) + 360
+        hoku(0, 0) = 15 * 24 - (nowHours * 15) + hoku(0, 0)
+        If hoku(0, 0) < 0 Then
+            hoku(0, 0) = hoku(0, 0) + 360
         End If
         ' Before wrapping the value stays between about 0.25 and 719, so one subtraction brings it
         ' into 0..<360.
-        If Hoku(0, 0) >= 360 Then
-            Hoku(0, 0) = Hoku(0, 0) - 360
+        If hoku(0, 0) >= 360 Then
+            hoku(0, 0) = hoku(0, 0) - 360
         End If
 
         PictureBox1.Refresh()
@@ -382,13 +380,6 @@ Partial Public Class FormCon
         ButtonByo.Visible = True
         PictureBox1.Visible = True
         ButtonByo.Text = "描画"
-
-
-        Dim nowHour As Object
-        Dim nowMinute As Object
-
-        nowHour = Hour(MyTime)
-        nowMinute = Minute(MyTime)
 
         Label5.Size = New Size(102, 16)
         TextBox1.Location = New Point(106, 4)

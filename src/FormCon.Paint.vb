@@ -66,10 +66,9 @@ Partial Public Class FormCon
                 SHImg.Dispose() : SHBufa.Dispose()
 
             Case 2
-                Dim L2Br, L2Br1, L2Br2 As SolidBrush, L2La, L2Lo, L2K, F2su As Object, F2tu As Integer, L2FG As Object
+                Dim L2Br, L2Br1 As SolidBrush, L2La, L2Lo, L2K, F2su As Object, F2tu As Integer, L2FG As Object
                 L2Br = New SolidBrush(Color.DarkBlue)
                 L2Br1 = New SolidBrush(Color.Yellow)
-                L2Br2 = New SolidBrush(Color.Red)
                 L2K = 116 : F2su = 90
                 ' Sky disc of radius 90 centred at (116, 90), with the pole marked at its centre.
                 e.Graphics.FillEllipse(L2Br, CInt(L2K - 90), CInt(F2su - 90), 180, 180)
@@ -100,7 +99,7 @@ Partial Public Class FormCon
                 e.Graphics.DrawString("西", CType(L2FG, Font), BlackBrush, 46, 205)
                 e.Graphics.DrawString("東", CType(L2FG, Font), BlackBrush, 181, 205)
                 e.Graphics.DrawString("南", CType(L2FG, Font), BlackBrush, 111, 220)
-                L2Br.Dispose() : L2Br1.Dispose() : L2Br2.Dispose() : L2FG.Dispose()
+                L2Br.Dispose() : L2Br1.Dispose() : L2FG.Dispose()
 
             Case 11
                 Dim NT_Img As Image
