@@ -23,7 +23,7 @@ Partial Public Class FormCon
 
             Case 1
                 ' 方角を描く
-                Dim SHP As Pen, SHP1 As SolidBrush, FG1 As Object
+                Dim SHP As Pen, SHP1 As SolidBrush, FG1 As Font
                 Dim SHImg As Image, SHBufa As Image, SIk As SolidBrush, Ek As SolidBrush
 
                 SHP = New Pen(Color.MidnightBlue)
@@ -58,15 +58,15 @@ Partial Public Class FormCon
 
                 ' 東西南北の表示
                 FG1 = New Font("MS UI Gothic", 9, FontStyle.Bold)
-                e.Graphics.DrawString("北", CType(FG1, Font), BlackBrush, CSng(kixt), CSng(kiyt))
-                e.Graphics.DrawString("南", CType(FG1, Font), BlackBrush, CSng(mixt), CSng(miyt))
-                e.Graphics.DrawString("西", CType(FG1, Font), BlackBrush, CSng(nixt), CSng(niyt))
-                e.Graphics.DrawString("東", CType(FG1, Font), BlackBrush, CSng(hixt), CSng(hiyt))
+                e.Graphics.DrawString("北", FG1, BlackBrush, CSng(kixt), CSng(kiyt))
+                e.Graphics.DrawString("南", FG1, BlackBrush, CSng(mixt), CSng(miyt))
+                e.Graphics.DrawString("西", FG1, BlackBrush, CSng(nixt), CSng(niyt))
+                e.Graphics.DrawString("東", FG1, BlackBrush, CSng(hixt), CSng(hiyt))
                 SHP.Dispose() : SHP1.Dispose() : SIk.Dispose() : Ek.Dispose() : FG1.Dispose()
                 SHImg.Dispose() : SHBufa.Dispose()
 
             Case 2
-                Dim L2Br, L2Br1 As SolidBrush, L2La, L2Lo, L2K, F2su As Object, F2tu As Integer, L2FG As Object
+                Dim L2Br, L2Br1 As SolidBrush, L2La, L2Lo, L2K, F2su As Object, F2tu As Integer, L2FG As Font
                 L2Br = New SolidBrush(Color.DarkBlue)
                 L2Br1 = New SolidBrush(Color.Yellow)
                 L2K = 116 : F2su = 90
@@ -95,10 +95,10 @@ Partial Public Class FormCon
                 Next
 
                 L2FG = New Font("MS UI Gothic", 9, FontStyle.Bold)
-                e.Graphics.DrawString("北", CType(L2FG, Font), BlackBrush, 111, 190)
-                e.Graphics.DrawString("西", CType(L2FG, Font), BlackBrush, 46, 205)
-                e.Graphics.DrawString("東", CType(L2FG, Font), BlackBrush, 181, 205)
-                e.Graphics.DrawString("南", CType(L2FG, Font), BlackBrush, 111, 220)
+                e.Graphics.DrawString("北", L2FG, BlackBrush, 111, 190)
+                e.Graphics.DrawString("西", L2FG, BlackBrush, 46, 205)
+                e.Graphics.DrawString("東", L2FG, BlackBrush, 181, 205)
+                e.Graphics.DrawString("南", L2FG, BlackBrush, 111, 220)
                 L2Br.Dispose() : L2Br1.Dispose() : L2FG.Dispose()
 
             Case 11
@@ -108,7 +108,7 @@ Partial Public Class FormCon
                 NT_Img.Dispose()
 
             Case 12 '北極星
-                Dim NkX, NkY, NM, NS, NFont As Object, NI As Integer
+                Dim NkX, NkY, NM, NS As Object, NFont As Font, NI As Integer
                 Dim NT_Br, NT_Br1, NT_Br2 As SolidBrush
 
                 NT_Br = New SolidBrush(Color.DarkBlue)
@@ -134,9 +134,9 @@ Partial Public Class FormCon
                 Next
 
                 NFont = New Font("MS UI Gothic", 9, FontStyle.Regular)
-                e.Graphics.DrawString("カシオペア座", CType(NFont, Font), NT_Br2, 20, 65)
-                e.Graphics.DrawString("北極星", CType(NFont, Font), NT_Br2, 100, 55)
-                e.Graphics.DrawString("北斗七星", CType(NFont, Font), NT_Br2, 165, 80)
+                e.Graphics.DrawString("カシオペア座", NFont, NT_Br2, 20, 65)
+                e.Graphics.DrawString("北極星", NFont, NT_Br2, 100, 55)
+                e.Graphics.DrawString("北斗七星", NFont, NT_Br2, 165, 80)
                 NT_Br.Dispose() : NT_Br1.Dispose() : NT_Br2.Dispose() : NFont.Dispose()
 
             Case 3, 13
@@ -216,14 +216,14 @@ Partial Public Class FormCon
                 End If
 
                 ' 東西南北の表示
-                Dim FG11 As Object, KCol14 As Integer
+                Dim FG11 As Font, KCol14 As Integer
                 FG11 = New Font("MS UI Gothic", 9, FontStyle.Bold)
 
                 '               文字を描き込みます
-                e.Graphics.DrawString("北", CType(FG11, Font), BlackBrush, 110, V)
-                e.Graphics.DrawString("南", CType(FG11, Font), BlackBrush, 110, (Y + 15))
-                e.Graphics.DrawString("西", CType(FG11, Font), BlackBrush, 15, Y)
-                e.Graphics.DrawString("東", CType(FG11, Font), BlackBrush, 205, Y)
+                e.Graphics.DrawString("北", FG11, BlackBrush, 110, V)
+                e.Graphics.DrawString("南", FG11, BlackBrush, 110, (Y + 15))
+                e.Graphics.DrawString("西", FG11, BlackBrush, 15, Y)
+                e.Graphics.DrawString("東", FG11, BlackBrush, 205, Y)
 
                 For KCol14 = 0 To 12
                     CapX = Math.Cos(((90 - KazHeiX(KCol14)) * Math.PI / 180))
@@ -239,11 +239,11 @@ Partial Public Class FormCon
                     ' labelled 1 to 6.
                     Select Case KCol14
                         Case 0 To 6 'ここは調整がつかない（数値）
-                            e.Graphics.DrawString(CStr(KCol14 + 6), CType(FG11, Font), SDraw, CSng(Hx - 5), CSng(Hy))
+                            e.Graphics.DrawString(CStr(KCol14 + 6), FG11, SDraw, CSng(Hx - 5), CSng(Hy))
                         Case 7 To 10
-                            e.Graphics.DrawString(CStr(KCol14 - 6), CType(FG11, Font), BlackBrush, CSng(Hx), CSng(Hy))
+                            e.Graphics.DrawString(CStr(KCol14 - 6), FG11, BlackBrush, CSng(Hx), CSng(Hy))
                         Case 11, 12
-                            e.Graphics.DrawString(CStr(KCol14 - 6), CType(FG11, Font), BlackBrush, CSng(Hx - 5), CSng(Hy))
+                            e.Graphics.DrawString(CStr(KCol14 - 6), FG11, BlackBrush, CSng(Hx - 5), CSng(Hy))
                     End Select
                 Next
                 SDraw.Dispose() : myGra.Dispose() : FG11.Dispose()
@@ -279,10 +279,10 @@ Partial Public Class FormCon
                     ens = KenX + (rX * ins)
                     enst = KenY + (rY * ins)
 
-                    Dim FG341 As Object
+                    Dim FG341 As Font
                     FG341 = New Font("MS UI Gothic", 9, FontStyle.Bold)
-                    e.Graphics.DrawString(Str((futot - 27) * 10), CType(FG341, Font), BlackBrush, CSng(ens), CSng(enst))
-                    e.Graphics.DrawString("視点", CType(FG341, Font), BlackBrush, CSng(KenX + 10), CSng(KenY - 3))
+                    e.Graphics.DrawString(Str((futot - 27) * 10), FG341, BlackBrush, CSng(ens), CSng(enst))
+                    e.Graphics.DrawString("視点", FG341, BlackBrush, CSng(KenX + 10), CSng(KenY - 3))
                     FG341.Dispose()
                 Next
 
