@@ -6,16 +6,16 @@ Partial Public Class FormCon
 
         Dim BlackPen As New Pen(Color.Black)
         Dim BlackBrush As New SolidBrush(Color.Black)
-        Dim H, ka, KCol, M As Object
-        Dim Y, V As Single
-        Dim SDraw As System.Drawing.SolidBrush
-        Dim myGra As Pen
+        Dim H, DialY, DialX, M As Object
+        Dim Y, NorthY As Single
+        Dim BlueBrush As System.Drawing.SolidBrush
+        Dim RedPen As Pen
         Dim CapX, CapY, Hx, Hy As Object
         Dim Masu(), KazHeiX() As Object
 
-        Dim KenX, KenY, kunsb, ins, ens, enst, WUP, rX, rY As Object
+        Dim KenX, KenY, Deg, LabelLen, EndX, EndY, SpokeLen, rX, rY As Object
         Dim Img341 As Image
-        Dim futot As Integer
+        Dim Tens As Integer
 
         ' SunHoFg picks the diagram: 1 compass, 2 rotated stars, 11 image only, 12 pole star, 3
         ' and 13 sun hours, 4 and 14 angle scale. Any other value paints nothing.
@@ -24,7 +24,7 @@ Partial Public Class FormCon
             Case 1
                 ' 方角を描く
                 Dim SHP As Pen, SHP1 As SolidBrush, FG1 As Font
-                Dim SHImg As Image, SHBufa As Image, SIk As SolidBrush, Ek As SolidBrush
+                Dim SHImg As Image, SHBufa As Image, SHBlack As SolidBrush, SHGray As SolidBrush
 
                 SHP = New Pen(Color.MidnightBlue)
                 SHP1 = New SolidBrush(Color.MidnightBlue)
@@ -37,18 +37,18 @@ Partial Public Class FormCon
                 e.Graphics.DrawImage(SHImg, 72, 0)
                 e.Graphics.DrawImage(SHBufa, 72, 147)
 
-                SIk = New SolidBrush(Color.Black)
+                SHBlack = New SolidBrush(Color.Black)
                 ' The needle is two triangles sharing the north-south edge, black on the east half
                 ' and dark gray on the west.
                 Dim S6 As New Point(CInt(kix), CInt(kiy))
                 Dim S7 As New Point(CInt(hix), CInt(hiy))
                 Dim S8 As New Point(CInt(mix), CInt(miy))
                 Dim Sp1() As Point = {S6, S7, S8}
-                e.Graphics.FillPolygon(SIk, Sp1)
-                Ek = New SolidBrush(Color.DarkGray)
+                e.Graphics.FillPolygon(SHBlack, Sp1)
+                SHGray = New SolidBrush(Color.DarkGray)
                 Dim S10 As New Point(CInt(nix), CInt(niy))
                 Dim Sp2() As Point = {S6, S10, S8}
-                e.Graphics.FillPolygon(Ek, Sp2)
+                e.Graphics.FillPolygon(SHGray, Sp2)
 
                 ' 線（針状）の描画
                 e.Graphics.DrawLine(SHP, CInt(kix), CInt(kiy), CInt(mix), CInt(miy))
@@ -62,36 +62,36 @@ Partial Public Class FormCon
                 e.Graphics.DrawString("南", FG1, BlackBrush, CSng(mixt), CSng(miyt))
                 e.Graphics.DrawString("西", FG1, BlackBrush, CSng(nixt), CSng(niyt))
                 e.Graphics.DrawString("東", FG1, BlackBrush, CSng(hixt), CSng(hiyt))
-                SHP.Dispose() : SHP1.Dispose() : SIk.Dispose() : Ek.Dispose() : FG1.Dispose()
+                SHP.Dispose() : SHP1.Dispose() : SHBlack.Dispose() : SHGray.Dispose() : FG1.Dispose()
                 SHImg.Dispose() : SHBufa.Dispose()
 
             Case 2
-                Dim L2Br, L2Br1 As SolidBrush, L2La, L2Lo, L2K, F2su As Object, F2tu As Integer, L2FG As Font
+                Dim L2Br, L2Br1 As SolidBrush, L2StarX, L2StarY, L2X, L2Y As Object, L2Star As Integer, L2FG As Font
                 L2Br = New SolidBrush(Color.DarkBlue)
                 L2Br1 = New SolidBrush(Color.Yellow)
-                L2K = 116 : F2su = 90
+                L2X = 116 : L2Y = 90
                 ' Sky disc of radius 90 centred at (116, 90), with the pole marked at its centre.
-                e.Graphics.FillEllipse(L2Br, CInt(L2K - 90), CInt(F2su - 90), 180, 180)
-                e.Graphics.FillEllipse(L2Br1, CInt(L2K - 2), CInt(F2su - 2), 3, 3)
+                e.Graphics.FillEllipse(L2Br, CInt(L2X - 90), CInt(L2Y - 90), 180, 180)
+                e.Graphics.FillEllipse(L2Br1, CInt(L2X - 2), CInt(L2Y - 2), 3, 3)
 
                 ' Row 0 of hoku: column 0 is the rotation that Hokkyoku set, left as it is so that
                 ' every paint draws the same, and column 1 holds each star's working angle in turn.
-                For F2tu = 1 To 12
+                For L2Star = 1 To 12
                     ' Stars are rows 1 to 12, with the angle in degrees in column 1 and the
                     ' distance from centre in pixels in column 2. Each is turned by 360 minus the
                     ' rotation. One subtraction only folds sums below 720 into range, e.g. 350 + 20
                     ' = 370 becomes 10.
-                    hoku(0, 1) = (360 - hoku(0, 0) + hoku(F2tu, 1))
+                    hoku(0, 1) = (360 - hoku(0, 0) + hoku(L2Star, 1))
                     If 360 <= hoku(0, 1) Then
                         hoku(0, 1) = (hoku(0, 1) - 360)
                     End If
-                    L2La = -Math.Cos(hoku(0, 1) * Math.PI / 180)
-                    L2Lo = Math.Sin(hoku(0, 1) * Math.PI / 180)
+                    L2StarX = -Math.Cos(hoku(0, 1) * Math.PI / 180)
+                    L2StarY = Math.Sin(hoku(0, 1) * Math.PI / 180)
                     ' Screen y grows downward, so subtracting sin puts 90 degrees straight up.
                     ' Angle 90 at radius 50 lands at (116, 40).
-                    L2La = L2K - (L2La * hoku(F2tu, 2))
-                    L2Lo = F2su - (L2Lo * hoku(F2tu, 2))
-                    e.Graphics.FillEllipse(L2Br1, CInt(L2La), CInt(L2Lo), 2, 2)
+                    L2StarX = L2X - (L2StarX * hoku(L2Star, 2))
+                    L2StarY = L2Y - (L2StarY * hoku(L2Star, 2))
+                    e.Graphics.FillEllipse(L2Br1, CInt(L2StarX), CInt(L2StarY), 2, 2)
                 Next
 
                 L2FG = New Font("MS UI Gothic", 9, FontStyle.Bold)
@@ -108,7 +108,7 @@ Partial Public Class FormCon
                 NT_Img.Dispose()
 
             Case 12 '北極星
-                Dim NkX, NkY, NM, NS As Object, NFont As Font, NI As Integer
+                Dim NkX, NkY, NStarX, NStarY As Object, NFont As Font, NStar As Integer
                 Dim NT_Br, NT_Br1, NT_Br2 As SolidBrush
 
                 NT_Br = New SolidBrush(Color.DarkBlue)
@@ -121,16 +121,16 @@ Partial Public Class FormCon
 
                 ' Mode 12 always draws the stars without rotation.
                 hoku(0, 0) = 0
-                For NI = 1 To 12
-                    hoku(0, 1) = (hoku(0, 0) + hoku(NI, 1))
+                For NStar = 1 To 12
+                    hoku(0, 1) = (hoku(0, 0) + hoku(NStar, 1))
                     If 360 <= hoku(0, 1) Then
                         hoku(0, 1) = (hoku(0, 1) - 360)
                     End If
-                    NM = -Math.Cos(hoku(0, 1) * Math.PI / 180)
-                    NS = Math.Sin(hoku(0, 1) * Math.PI / 180)
-                    NM = NkX - (NM * hoku(NI, 2))
-                    NS = NkY - (NS * hoku(NI, 2))
-                    e.Graphics.FillEllipse(NT_Br1, CInt(NM), CInt(NS), 2, 2)
+                    NStarX = -Math.Cos(hoku(0, 1) * Math.PI / 180)
+                    NStarY = Math.Sin(hoku(0, 1) * Math.PI / 180)
+                    NStarX = NkX - (NStarX * hoku(NStar, 2))
+                    NStarY = NkY - (NStarY * hoku(NStar, 2))
+                    e.Graphics.FillEllipse(NT_Br1, CInt(NStarX), CInt(NStarY), 2, 2)
                 Next
 
                 NFont = New Font("MS UI Gothic", 9, FontStyle.Regular)
@@ -141,11 +141,11 @@ Partial Public Class FormCon
 
             Case 3, 13
 
-                Dim M1flag As Integer
+                Dim ScaleNo As Integer
                 Y = 205
-                V = 25
-                KCol = 116
-                ka = 200
+                NorthY = 25
+                DialX = 116
+                DialY = 200
                 ' Tick lengths for hours 6 to 18 in index 0 to 12. Index 13 is the length of the
                 ' current-time hand.
                 Masu = New Object() {100, 110, 120, 125, 129, 132, 135, 132, 129, 125, 120, 110, 100, 170}
@@ -153,9 +153,9 @@ Partial Public Class FormCon
                 '1.0472日の出入りの角度(度）  8.335/60/(24-（6:00-16:35））*360
                 KazHeiX = New Object() {270, 294, 316, 331, 343, 352, 360, 368, 377, 389, 404, 426, 450, 0}
 
-                SDraw = New System.Drawing.SolidBrush(Color.MidnightBlue)
+                BlueBrush = New System.Drawing.SolidBrush(Color.MidnightBlue)
 
-                myGra = New Pen(System.Drawing.Color.Red)
+                RedPen = New Pen(System.Drawing.Color.Red)
 
                 If SunHoFg = 3 Then
                     e.Graphics.DrawLine(BlackPen, 116, 40, 116, 50)
@@ -197,65 +197,65 @@ Partial Public Class FormCon
                     Else
                         CapX = Math.Cos(((90 - KazHeiX(13)) * Math.PI / 180))
                         CapY = -Math.Sin(((90 - KazHeiX(13)) * Math.PI / 180))
-                        Hx = KCol + (CapX * Masu(13))
-                        Hy = ka + (CapY * Masu(13))
-                        e.Graphics.DrawLine(myGra, CInt(Hx), CInt(Hy), CInt(KCol), CInt(ka))
+                        Hx = DialX + (CapX * Masu(13))
+                        Hy = DialY + (CapY * Masu(13))
+                        e.Graphics.DrawLine(RedPen, CInt(Hx), CInt(Hy), CInt(DialX), CInt(DialY))
                     End If
                 Else
                     Y = 85
-                    V = 0
-                    ka = 90
+                    NorthY = 0
+                    DialY = 90
 
                     ' Mode 13 draws the ticks at 47 percent around y = 90, e.g. 135 becomes 63.45.
                     ' Masu(13) is not scaled because no hand is drawn here.
-                    For M1flag = 0 To 12
-                        Masu(M1flag) = Masu(M1flag) * 0.47
+                    For ScaleNo = 0 To 12
+                        Masu(ScaleNo) = Masu(ScaleNo) * 0.47
                     Next
 
-                    e.Graphics.DrawLine(myGra, 50, 10, CInt(KCol), CInt(ka))
+                    e.Graphics.DrawLine(RedPen, 50, 10, CInt(DialX), CInt(DialY))
                 End If
 
                 ' 東西南北の表示
-                Dim FG11 As Font, KCol14 As Integer
+                Dim FG11 As Font, HourNo As Integer
                 FG11 = New Font("MS UI Gothic", 9, FontStyle.Bold)
 
                 '               文字を描き込みます
-                e.Graphics.DrawString("北", FG11, BlackBrush, 110, V)
+                e.Graphics.DrawString("北", FG11, BlackBrush, 110, NorthY)
                 e.Graphics.DrawString("南", FG11, BlackBrush, 110, (Y + 15))
                 e.Graphics.DrawString("西", FG11, BlackBrush, 15, Y)
                 e.Graphics.DrawString("東", FG11, BlackBrush, 205, Y)
 
-                For KCol14 = 0 To 12
-                    CapX = Math.Cos(((90 - KazHeiX(KCol14)) * Math.PI / 180))
-                    CapY = -Math.Sin(((90 - KazHeiX(KCol14)) * Math.PI / 180))
-                    Hx = KCol + (CapX * Masu(KCol14))
-                    Hy = ka + (CapY * Masu(KCol14))
-                    e.Graphics.DrawLine(BlackPen, CInt(Hx), CInt(Hy), CInt(KCol), CInt(ka))
+                For HourNo = 0 To 12
+                    CapX = Math.Cos(((90 - KazHeiX(HourNo)) * Math.PI / 180))
+                    CapY = -Math.Sin(((90 - KazHeiX(HourNo)) * Math.PI / 180))
+                    Hx = DialX + (CapX * Masu(HourNo))
+                    Hy = DialY + (CapY * Masu(HourNo))
+                    e.Graphics.DrawLine(BlackPen, CInt(Hx), CInt(Hy), CInt(DialX), CInt(DialY))
                     ' Labels sit just past the tick end, pushed 10 pixels along x and 12 along y.
-                    Hx = KCol + (CapX * (Masu(KCol14) + 10))
-                    Hy = ka + (CapY * (Masu(KCol14) + 12))
+                    Hx = DialX + (CapX * (Masu(HourNo) + 10))
+                    Hy = DialY + (CapY * (Masu(HourNo) + 12))
 
                     ' Index 0 to 6 is labelled 6 to 12 in the blue brush. Index 7 to 12 is
                     ' labelled 1 to 6.
-                    Select Case KCol14
+                    Select Case HourNo
                         Case 0 To 6 'ここは調整がつかない（数値）
-                            e.Graphics.DrawString(CStr(KCol14 + 6), FG11, SDraw, CSng(Hx - 5), CSng(Hy))
+                            e.Graphics.DrawString(CStr(HourNo + 6), FG11, BlueBrush, CSng(Hx - 5), CSng(Hy))
                         Case 7 To 10
-                            e.Graphics.DrawString(CStr(KCol14 - 6), FG11, BlackBrush, CSng(Hx), CSng(Hy))
+                            e.Graphics.DrawString(CStr(HourNo - 6), FG11, BlackBrush, CSng(Hx), CSng(Hy))
                         Case 11, 12
-                            e.Graphics.DrawString(CStr(KCol14 - 6), FG11, BlackBrush, CSng(Hx - 5), CSng(Hy))
+                            e.Graphics.DrawString(CStr(HourNo - 6), FG11, BlackBrush, CSng(Hx - 5), CSng(Hy))
                     End Select
                 Next
-                SDraw.Dispose() : myGra.Dispose() : FG11.Dispose()
+                BlueBrush.Dispose() : RedPen.Dispose() : FG11.Dispose()
 
             Case 4, 14 '黄緯
 
-                KenX = 170 : KenY = 225 : WUP = 115
-                ins = 140
+                KenX = 170 : KenY = 225 : SpokeLen = 115
+                LabelLen = 140
                 If SunHoFg = 14 Then
                     ' Mode 14 uses a smaller scale over image 3.
-                    KenX = 160 : KenY = 85 : WUP = 65
-                    ins = 85
+                    KenX = 160 : KenY = 85 : SpokeLen = 65
+                    LabelLen = 85
                     '背景
                     Img341 = ImageList1.Images(3)
                     e.Graphics.DrawImage(Img341, 30, 0)
@@ -263,25 +263,25 @@ Partial Public Class FormCon
                 End If
                 e.Graphics.FillEllipse(BlackBrush, CInt(KenX), CInt(KenY), 5, 5)
 
-                ' futot 27 to 36 gives 270 to 360 degrees, from left horizontal to straight up,
-                ' labelled 0 to 90. At futot 30 the spoke points up-left, 30 degrees above
+                ' Tens 27 to 36 gives 270 to 360 degrees, from left horizontal to straight up,
+                ' labelled 0 to 90. At Tens 30 the spoke points up-left, 30 degrees above
                 ' horizontal, labelled 30.
-                For futot = 27 To 36
-                    kunsb = futot * 10
-                    rX = Math.Cos(((90 - kunsb) * Math.PI / 180)) '　緯度（三角関数）
-                    rY = -Math.Sin(((90 - kunsb) * Math.PI / 180))
-                    ens = KenX + (rX * WUP)
-                    enst = KenY + (rY * WUP)
+                For Tens = 27 To 36
+                    Deg = Tens * 10
+                    rX = Math.Cos(((90 - Deg) * Math.PI / 180)) '　緯度（三角関数）
+                    rY = -Math.Sin(((90 - Deg) * Math.PI / 180))
+                    EndX = KenX + (rX * SpokeLen)
+                    EndY = KenY + (rY * SpokeLen)
 
-                    e.Graphics.DrawLine(BlackPen, CInt(ens), CInt(enst), CInt(KenX), CInt(KenY))
+                    e.Graphics.DrawLine(BlackPen, CInt(EndX), CInt(EndY), CInt(KenX), CInt(KenY))
 
-                    ' Labels go at radius ins, beyond the spoke length WUP.
-                    ens = KenX + (rX * ins)
-                    enst = KenY + (rY * ins)
+                    ' Labels go at radius LabelLen, beyond the spoke length SpokeLen.
+                    EndX = KenX + (rX * LabelLen)
+                    EndY = KenY + (rY * LabelLen)
 
                     Dim FG341 As Font
                     FG341 = New Font("MS UI Gothic", 9, FontStyle.Bold)
-                    e.Graphics.DrawString(Str((futot - 27) * 10), FG341, BlackBrush, CSng(ens), CSng(enst))
+                    e.Graphics.DrawString(Str((Tens - 27) * 10), FG341, BlackBrush, CSng(EndX), CSng(EndY))
                     e.Graphics.DrawString("視点", FG341, BlackBrush, CSng(KenX + 10), CSng(KenY - 3))
                     FG341.Dispose()
                 Next
