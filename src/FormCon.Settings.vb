@@ -261,17 +261,17 @@ Partial Public Class FormCon
             ' it is missing, Load throws and only the message is shown.
             xmlSet.Load(FullFileName(0))
 
-            Dim xmlParent As XmlNode = xmlSet.DocumentElement.FirstChild
-            xmlParent.InnerText = SyoSet(0) & _
+            Dim xmlChild As XmlNode = xmlSet.DocumentElement.FirstChild
+            xmlChild.InnerText = SyoSet(0) & _
                                   "," & SyoSet(1) & _
                                   "," & SyoSet(2) & _
                                   "," & SyoSet(3) & _
                                   "," & SyoSet(4)
 
-            xmlParent = xmlSet.DocumentElement.FirstChild.NextSibling     '防災
+            xmlChild = xmlSet.DocumentElement.FirstChild.NextSibling     '防災
             ' Line breaks in the notes become tabs so the whole note fits in the last field of one
             ' element, and loading turns them back into line breaks.
-            xmlParent.InnerText = CheckBoxBou1.Checked & _
+            xmlChild.InnerText = CheckBoxBou1.Checked & _
                                   "," & CheckBoxBou2.Checked & _
                                   "," & CheckBoxBou3.Checked & _
                                   "," & CheckBoxBou4.Checked & _
@@ -283,8 +283,8 @@ Partial Public Class FormCon
                                   "," & CheckBoxBou10.Checked & _
                                   "," & CheckBoxBou11.Checked & _
                                   "," & Replace(TextBoxBou1.Text, vbCrLf, vbTab)
-            xmlParent = xmlSet.DocumentElement.FirstChild.NextSibling.NextSibling     '測高
-            xmlParent.InnerText = TextBoxSokkou1.Text & _
+            xmlChild = xmlSet.DocumentElement.FirstChild.NextSibling.NextSibling     '測高
+            xmlChild.InnerText = TextBoxSokkou1.Text & _
                                   "," & TextBoxSokkou2.Text & _
                                   "," & TextBoxSokkou3.Text & _
                                   "," & TextBoxSokkou4.Text & _
@@ -318,15 +318,15 @@ Partial Public Class FormCon
     '防災情報読込み
     Private Sub PoCoBouYomikomi()
         Try
-            Dim InputFile As String
+            Dim InputLine As String
             Dim sr As StreamReader = New StreamReader(FullFileName(2))
-            InputFile = ""
+            InputLine = ""
             TextBoxBou1.Text = ""
             ' Each line read is added with a line break; the Nothing at the end adds none.
             Do
-                InputFile = sr.ReadLine
-                If Not InputFile Is Nothing Then TextBoxBou1.Text = TextBoxBou1.Text & InputFile & vbCrLf
-            Loop While Not InputFile Is Nothing
+                InputLine = sr.ReadLine
+                If Not InputLine Is Nothing Then TextBoxBou1.Text = TextBoxBou1.Text & InputLine & vbCrLf
+            Loop While Not InputLine Is Nothing
             sr.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
