@@ -13,9 +13,9 @@ Partial Public Class FormCon
         Me.MIFile = New System.Windows.Forms.MenuItem
         Me.MIPoCYom = New System.Windows.Forms.MenuItem
         Me.MIPoCHoz = New System.Windows.Forms.MenuItem
-        Me.MenuItem1 = New System.Windows.Forms.MenuItem
+        Me.MIFileSep1 = New System.Windows.Forms.MenuItem
         Me.MISokHoz = New System.Windows.Forms.MenuItem
-        Me.MenuItem2 = New System.Windows.Forms.MenuItem
+        Me.MIFileSep2 = New System.Windows.Forms.MenuItem
         Me.MIBouYom = New System.Windows.Forms.MenuItem
         Me.MIBouHoz = New System.Windows.Forms.MenuItem
         Me.MIEnd = New System.Windows.Forms.MenuItem
@@ -23,9 +23,9 @@ Partial Public Class FormCon
         Me.MITai = New System.Windows.Forms.MenuItem
         Me.MIHok = New System.Windows.Forms.MenuItem
         Me.MIHid = New System.Windows.Forms.MenuItem
-        Me.MI11 = New System.Windows.Forms.MenuItem
+        Me.MIIdoSep1 = New System.Windows.Forms.MenuItem
         Me.MISok = New System.Windows.Forms.MenuItem
-        Me.MI12 = New System.Windows.Forms.MenuItem
+        Me.MIIdoSep2 = New System.Windows.Forms.MenuItem
         Me.MIBou = New System.Windows.Forms.MenuItem
         Me.MIList = New System.Windows.Forms.MenuItem
         Me.MISet = New System.Windows.Forms.MenuItem
@@ -34,11 +34,11 @@ Partial Public Class FormCon
         Me.MIHokTui = New System.Windows.Forms.MenuItem
         Me.MIHidTui = New System.Windows.Forms.MenuItem
         Me.MISokTui = New System.Windows.Forms.MenuItem
-        Me.MI51 = New System.Windows.Forms.MenuItem
+        Me.MIHelSep1 = New System.Windows.Forms.MenuItem
         Me.MISou = New System.Windows.Forms.MenuItem
-        Me.MI52 = New System.Windows.Forms.MenuItem
+        Me.MIHelSep2 = New System.Windows.Forms.MenuItem
         Me.MITyo = New System.Windows.Forms.MenuItem
-        Me.MI53 = New System.Windows.Forms.MenuItem
+        Me.MIHelSep3 = New System.Windows.Forms.MenuItem
         Me.MIVer = New System.Windows.Forms.MenuItem
         Me.PictureBox1 = New System.Windows.Forms.PictureBox
         Me.ButtonByo = New System.Windows.Forms.Button
@@ -132,9 +132,9 @@ Partial Public Class FormCon
         '
         Me.MIFile.MenuItems.Add(Me.MIPoCYom)
         Me.MIFile.MenuItems.Add(Me.MIPoCHoz)
-        Me.MIFile.MenuItems.Add(Me.MenuItem1)
+        Me.MIFile.MenuItems.Add(Me.MIFileSep1)
         Me.MIFile.MenuItems.Add(Me.MISokHoz)
-        Me.MIFile.MenuItems.Add(Me.MenuItem2)
+        Me.MIFile.MenuItems.Add(Me.MIFileSep2)
         Me.MIFile.MenuItems.Add(Me.MIBouYom)
         Me.MIFile.MenuItems.Add(Me.MIBouHoz)
         Me.MIFile.MenuItems.Add(Me.MIEnd)
@@ -148,17 +148,17 @@ Partial Public Class FormCon
         '
         Me.MIPoCHoz.Text = "ポコンパスの保存(PoCo4.xml)"
         '
-        'MenuItem1
+        'MIFileSep1
         '
-        Me.MenuItem1.Text = "-"
+        Me.MIFileSep1.Text = "-"
         '
         'MISokHoz
         '
         Me.MISokHoz.Text = "測高の追加保存(PoCo4Sok.csv)"
         '
-        'MenuItem2
+        'MIFileSep2
         '
-        Me.MenuItem2.Text = "-"
+        Me.MIFileSep2.Text = "-"
         '
         'MIBouYom
         '
@@ -177,9 +177,9 @@ Partial Public Class FormCon
         Me.MIIdo.MenuItems.Add(Me.MITai)
         Me.MIIdo.MenuItems.Add(Me.MIHok)
         Me.MIIdo.MenuItems.Add(Me.MIHid)
-        Me.MIIdo.MenuItems.Add(Me.MI11)
+        Me.MIIdo.MenuItems.Add(Me.MIIdoSep1)
         Me.MIIdo.MenuItems.Add(Me.MISok)
-        Me.MIIdo.MenuItems.Add(Me.MI12)
+        Me.MIIdo.MenuItems.Add(Me.MIIdoSep2)
         Me.MIIdo.MenuItems.Add(Me.MIBou)
         Me.MIIdo.Text = "移動"
         '
@@ -195,17 +195,17 @@ Partial Public Class FormCon
         '
         Me.MIHid.Text = "日時計"
         '
-        'MI11
+        'MIIdoSep1
         '
-        Me.MI11.Text = "-"
+        Me.MIIdoSep1.Text = "-"
         '
         'MISok
         '
         Me.MISok.Text = "測高"
         '
-        'MI12
+        'MIIdoSep2
         '
-        Me.MI12.Text = "-"
+        Me.MIIdoSep2.Text = "-"
         '
         'MIBou
         '
@@ -225,11 +225,11 @@ Partial Public Class FormCon
         Me.MenuItemHel.MenuItems.Add(Me.MIHokTui)
         Me.MenuItemHel.MenuItems.Add(Me.MIHidTui)
         Me.MenuItemHel.MenuItems.Add(Me.MISokTui)
-        Me.MenuItemHel.MenuItems.Add(Me.MI51)
+        Me.MenuItemHel.MenuItems.Add(Me.MIHelSep1)
         Me.MenuItemHel.MenuItems.Add(Me.MISou)
-        Me.MenuItemHel.MenuItems.Add(Me.MI52)
+        Me.MenuItemHel.MenuItems.Add(Me.MIHelSep2)
         Me.MenuItemHel.MenuItems.Add(Me.MITyo)
-        Me.MenuItemHel.MenuItems.Add(Me.MI53)
+        Me.MenuItemHel.MenuItems.Add(Me.MIHelSep3)
         Me.MenuItemHel.MenuItems.Add(Me.MIVer)
         Me.MenuItemHel.Text = "ヘルプ"
         '
@@ -249,25 +249,25 @@ Partial Public Class FormCon
         '
         Me.MISokTui.Text = "測高について"
         '
-        'MI51
+        'MIHelSep1
         '
-        Me.MI51.Text = "-"
+        Me.MIHelSep1.Text = "-"
         '
         'MISou
         '
         Me.MISou.Text = "操作方法と注意事項"
         '
-        'MI52
+        'MIHelSep2
         '
-        Me.MI52.Text = "-"
+        Me.MIHelSep2.Text = "-"
         '
         'MITyo
         '
         Me.MITyo.Text = "著作権"
         '
-        'MI53
+        'MIHelSep3
         '
-        Me.MI53.Text = "-"
+        Me.MIHelSep3.Text = "-"
         '
         'MIVer
         '

@@ -44,10 +44,10 @@ Partial Public Class FormCon
     Friend WithEvents RadioButtonSyoki3 As System.Windows.Forms.RadioButton
     Friend WithEvents RadioButtonSyoki5 As System.Windows.Forms.RadioButton
     Friend WithEvents MIHidTui As System.Windows.Forms.MenuItem
-    Friend WithEvents MI53 As System.Windows.Forms.MenuItem
+    Friend WithEvents MIHelSep3 As System.Windows.Forms.MenuItem
     Friend WithEvents MIBouHoz As System.Windows.Forms.MenuItem
     Friend WithEvents MITyo As System.Windows.Forms.MenuItem
-    Friend WithEvents MI52 As System.Windows.Forms.MenuItem
+    Friend WithEvents MIHelSep2 As System.Windows.Forms.MenuItem
     Friend WithEvents MISou As System.Windows.Forms.MenuItem
     Friend WithEvents MISokTui As System.Windows.Forms.MenuItem
     Friend WithEvents MIHokTui As System.Windows.Forms.MenuItem
@@ -55,9 +55,9 @@ Partial Public Class FormCon
     Friend WithEvents MISet As System.Windows.Forms.MenuItem
     Friend WithEvents MIList As System.Windows.Forms.MenuItem
     Friend WithEvents MIBouYom As System.Windows.Forms.MenuItem
-    Friend WithEvents MenuItem2 As System.Windows.Forms.MenuItem
+    Friend WithEvents MIFileSep2 As System.Windows.Forms.MenuItem
     Friend WithEvents MISokHoz As System.Windows.Forms.MenuItem
-    Friend WithEvents MenuItem1 As System.Windows.Forms.MenuItem
+    Friend WithEvents MIFileSep1 As System.Windows.Forms.MenuItem
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
     Friend WithEvents MIBou As System.Windows.Forms.MenuItem
     Friend WithEvents ImageList1 As System.Windows.Forms.ImageList
@@ -65,7 +65,7 @@ Partial Public Class FormCon
     Friend WithEvents Label5 As System.Windows.Forms.Label
     Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
     Friend WithEvents TextBoxBou3 As System.Windows.Forms.TextBox
-    Friend WithEvents MI12 As System.Windows.Forms.MenuItem
+    Friend WithEvents MIIdoSep2 As System.Windows.Forms.MenuItem
     Friend WithEvents TextBoxBou2 As System.Windows.Forms.TextBox
     Friend WithEvents LabelBou2 As System.Windows.Forms.Label
     Friend WithEvents TextBoxBou1 As System.Windows.Forms.TextBox
@@ -91,7 +91,7 @@ Partial Public Class FormCon
     Friend WithEvents LabelSyoki7 As System.Windows.Forms.Label
     Friend WithEvents PanelSyoki5 As System.Windows.Forms.Panel
     Friend WithEvents RadioButtonSyoki44 As System.Windows.Forms.RadioButton
-    Friend WithEvents MI11 As System.Windows.Forms.MenuItem
+    Friend WithEvents MIIdoSep1 As System.Windows.Forms.MenuItem
     Friend WithEvents RadioButtonSyoki43 As System.Windows.Forms.RadioButton
     Friend WithEvents RadioButtonSyoki42 As System.Windows.Forms.RadioButton
     Friend WithEvents RadioButtonSyoki41 As System.Windows.Forms.RadioButton
@@ -144,7 +144,7 @@ Partial Public Class FormCon
     Friend WithEvents TextBoxSokkou5 As System.Windows.Forms.TextBox
     Friend WithEvents MenuItemHel As System.Windows.Forms.MenuItem
     Friend WithEvents MIIdo As System.Windows.Forms.MenuItem
-    Friend WithEvents MI51 As System.Windows.Forms.MenuItem
+    Friend WithEvents MIHelSep1 As System.Windows.Forms.MenuItem
     Friend WithEvents LabelSyoki1 As System.Windows.Forms.Label
     Friend WithEvents MIVer As System.Windows.Forms.MenuItem
     Friend WithEvents MIFile As System.Windows.Forms.MenuItem
